@@ -6,10 +6,13 @@ Public Class regen
             MsgBox("The textbox for the model to regen contains a space." & vbNewLine & "The object cannot have a space in it's name." & vbNewLine & vbNewLine & vbNewLine & "Rename the object you wish to regen.", MsgBoxStyle.Exclamation, "RSG - Error")
             Exit Sub
         End If
+        If txtdigits.Text = "" Or txtdigits.Text Like "*[!0-9]*" Then
+            MsgBox("The textbox for the seconds between each respawn is empty or holds more than digits." & vbNewLine & vbNewLine & vbNewLine & "Type the seconds in digits only.", MsgBoxStyle.Exclamation, "RSG - Error")
+            Exit Sub
+        End If
         code.Label1.Text = "Go to your map, click 'Workspace' in the explorer, and do Insert>Object>Script. Copy and Paste this code in"
-        ' The name is appended unquoted after game.Workspace., and the seconds text goes into
-        ' wait() unchecked; only the box's 5-character limit bounds it, and an empty box gives
-        ' wait().
+        ' The name is appended unquoted after game.Workspace., and the seconds, digits only,
+        ' go into wait().
         code.TextBox1.Text = "model = game.Workspace." & txtname.Text & vbNewLine & My.Settings.regen_start & "wait(" & txtdigits.Text & ")" & My.Settings.regen_end
         code.ShowDialog()
     End Sub

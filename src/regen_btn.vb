@@ -5,6 +5,10 @@ Public Class regen_btn
             MsgBox("The textbox for the model to regen contains a space." & vbNewLine & "The object cannot have a space in it's name." & vbNewLine & vbNewLine & vbNewLine & "Rename the object you wish to regen.", MsgBoxStyle.Exclamation, "RSG - Error")
             Exit Sub
         End If
+        If txtdigits.Text = "" Or txtdigits.Text Like "*[!0-9]*" Then
+            MsgBox("The textbox for the seconds between each respawn is empty or holds more than digits." & vbNewLine & vbNewLine & vbNewLine & "Type the seconds in digits only.", MsgBoxStyle.Exclamation, "RSG - Error")
+            Exit Sub
+        End If
         If color.Tag Is Nothing Then
             MsgBox("No color is picked for the button." & vbNewLine & "Click 'color' and pick the color of the button.", MsgBoxStyle.Exclamation, "RSG - Error")
             Exit Sub

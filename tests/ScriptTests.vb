@@ -41,6 +41,9 @@ Public Class ScriptTests
         Assert.StartsWith("Go to your map, click 'Workspace'", Forms.code.Label1.Text)
         Assert.Equal("model = game.Workspace.Brick" & vbNewLine & "startwait(30)end", Forms.code.TextBox1.Text)
 
+        regen.txtdigits.Text = "3x"
+        Assert.Equal({"RSG - Error"}, Dialogs(AddressOf regen.Button1.PerformClick))
+        regen.txtdigits.Text = "30"
         regen.txtname.Text = "My Brick"
         Assert.Equal({"RSG - Error"}, Dialogs(AddressOf regen.Button1.PerformClick))
 
@@ -62,6 +65,9 @@ Public Class ScriptTests
         button.txtdigits.Text = "10"
         Assert.Equal({"Select a color"}, Dialogs(AddressOf button.Button3.PerformClick, Sub(picker) RaiseProtected(Forms.color.p21, "OnClick", EventArgs.Empty)))
         Dialogs(AddressOf button.Button3.PerformClick)
+        button.txtdigits.Text = ""
+        Assert.Equal({"RSG - Error"}, Dialogs(AddressOf button.Button1.PerformClick))
+        button.txtdigits.Text = "10"
         Assert.Equal({"Generated Script"}, Dialogs(AddressOf button.Button1.PerformClick))
         Assert.Equal("model = game.Workspace.Door" & vbNewLine & "color = BrickColor.new(21)" & vbNewLine & "startwait(10)end", Forms.code.TextBox1.Text)
     End Sub
@@ -71,6 +77,7 @@ Public Class ScriptTests
         Forms.color = Nothing
         Forms.regen_btn.Show()
         Forms.regen_btn.txtname.Text = "Door"
+        Forms.regen_btn.txtdigits.Text = "10"
         Assert.Equal({"RSG - Error"}, Dialogs(AddressOf Forms.regen_btn.Button1.PerformClick))
         Assert.Null(Forms.color.Tag)
     End Sub
